@@ -2,14 +2,15 @@ Public Class frmTopKeywords
     Dim global_sCommonWords() As String = {"the", "and", "for", "with", "that", "this", "are", "was", "you", "from", "have", "not", "but", "all", "can", "your", "will", "has", "its", "our", "they", "their"}
 
     Private Sub btnGetKeywords_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetKeywords.Click
+        Dim sUrl As String = txtUrl.Text.Trim()
         lstKeywords.Items.Clear()
-        If txtUrl.Text.Trim() = "" Then
+        If sUrl = "" Then
             lstKeywords.Items.Add("Please enter a web page address.")
             Exit Sub
         End If
         Try
             Using client As New System.Net.WebClient()
-                lstKeywords.Items.AddRange(GetTopKeywords(client.DownloadString(txtUrl.Text.Trim())))
+                lstKeywords.Items.AddRange(GetTopKeywords(client.DownloadString(sUrl)))
             End Using
         Catch ex As Exception
             lstKeywords.Items.Add("Could not read the page: " & ex.Message)
