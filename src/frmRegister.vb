@@ -46,7 +46,6 @@ Public Class frmRegister
         Dim dblWaitTil As Date
         Application.DoEvents()
         Try
-            Now.AddSeconds(0.0000115740740740741)
             dblWaitTil = Now.AddSeconds(0.0000115740740740741).AddSeconds(dblSecs)
             ' Busy-waits, calling DoEvents so the form stays responsive.
             Do Until Now > dblWaitTil
