@@ -43,12 +43,12 @@ Public Class frmRegister
     End Sub
 
     Public Sub StraightDelay(ByVal dblSecs As Double)
-        Dim dblWaitTil As Date
+        Dim dtWaitTil As Date
         Application.DoEvents()
         Try
-            dblWaitTil = Now.AddSeconds(0.0000115740740740741).AddSeconds(dblSecs)
+            dtWaitTil = Now.AddSeconds(0.0000115740740740741).AddSeconds(dblSecs)
             ' Busy-waits, calling DoEvents so the form stays responsive.
-            Do Until Now > dblWaitTil
+            Do Until Now > dtWaitTil
                 Application.DoEvents() ' Allow program to do other events.
             Loop
             Exit Sub
